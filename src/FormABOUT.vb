@@ -1,9 +1,6 @@
 Partial Public Class FormABOUT
    Private FormMAIN As Form
-   ''' <summary>
-   ''' Caller must pass a Form: the untyped parameter is converted to Form when stored below.
-   ''' </summary>
-   Public Sub New(ByVal FormMAIN)
+   Public Sub New(ByVal FormMAIN As Form)
       Me.FormMAIN = FormMAIN
       ' This call is required by the Windows Form Designer.
       InitializeComponent()

@@ -6,7 +6,7 @@ Public Class FormFRAMESERVE
 
     Private FormMAIN As Form
 
-    Sub New(ByVal FormMAIN)
+    Sub New(ByVal FormMAIN As Form)
         MyBase.New()
         Me.FormMAIN = FormMAIN
         InitializeComponent()
