@@ -6,7 +6,7 @@ Partial Public Class FormABOUT
       InitializeComponent()
       ' Add any initialization after the InitializeComponent() call
    End Sub
-   'buttons & labels change position on mouse down
+   'pictures change position on mouse down
    Private Sub butABOUT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butABOUT.Click
       ' The control box is off, so this button is the visible way to dismiss the dialog.
       Me.Close()
